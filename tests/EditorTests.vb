@@ -14,6 +14,7 @@ Public Class EditorTests
     Private ReadOnly shown As New List(Of String)
     Private WithEvents answerer As New Timer With {.Interval = 50}
 
+    ' The campaign folder is also the working folder, where path.dat names it.
     Public Sub New()
         Directory.CreateDirectory(campaign)
         Directory.SetCurrentDirectory(campaign)
@@ -27,7 +28,7 @@ Public Class EditorTests
     End Sub
 
     Private Sub Write(name As String, ParamArray lines() As String)
-        File.WriteAllText(Path.Combine(campaign, name), String.Join(vbCrLf, lines) & vbCrLf)
+        File.WriteAllText(name, String.Join(vbCrLf, lines) & vbCrLf)
     End Sub
 
     ' Queues the buttons to click, in turn, on the modal dialogs that the next steps open.
@@ -132,7 +133,7 @@ Public Class EditorTests
 
         Assert.Equal("Data saved successfully.", shown.Last())
         Assert.Equal("Aria II|Mage|1|2|3|4|5|6|7|30|40|12|13|14|15|16|17|18|21|22|50|WIND|".Replace("|", vbCrLf),
-                     File.ReadAllText(Path.Combine(campaign, "character0.dat")))
+                     File.ReadAllText("character0.dat"))
         ed.Close()
     End Sub
 
@@ -142,7 +143,7 @@ Public Class EditorTests
         Dim broken = Aria.ToArray()
         broken(5) = "many"
         Write("character1.dat", broken)
-        Dim before = File.ReadAllText(Path.Combine(campaign, "character1.dat"))
+        Dim before = File.ReadAllText("character1.dat")
         Dim ed = Open("OK")
 
         Click("OK", "Yes", "OK")
@@ -150,13 +151,13 @@ Public Class EditorTests
         Assert.Equal({"Failed to process file!", "Would you like to reformat the file to valid default values?",
                       "Data saved successfully."}, shown.Skip(1))
         Assert.Equal(vbCrLf & vbCrLf & String.Concat(Enumerable.Repeat("0" & vbCrLf, 19)) & vbCrLf,
-                     File.ReadAllText(Path.Combine(campaign, "character0.dat")))
+                     File.ReadAllText("character0.dat"))
         Assert.True(ed.SaveButton.Enabled)
 
         Click("OK", "No")
         ed.FileSelector.SelectedIndex = 1
         Assert.Equal(6, shown.Count)
-        Assert.Equal(before, File.ReadAllText(Path.Combine(campaign, "character1.dat")))
+        Assert.Equal(before, File.ReadAllText("character1.dat"))
         Assert.False(ed.SaveButton.Enabled)
         ed.Close()
     End Sub
