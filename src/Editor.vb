@@ -69,7 +69,7 @@ Public Class Editor
         Portrait.Visible = False
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Editor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ''read path file
         Try
             ' path.dat is resolved against the working directory, and only its first line is used
